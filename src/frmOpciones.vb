@@ -216,7 +216,7 @@ Public Class frmOpciones
     ''' The wide text button and the icon button beside it share this handler.
     ''' </summary>
     Private Sub cmdPermisossEmpleados_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPermisossEmpleados.Click, Button1.Click
-        Dim frm As frmPermisosEmpleados = frmPermisosEmpleados.Instance(cnn, disco, proc, idiomaTrad)
+        Dim frm As frmPermisosAdministracion = frmPermisosAdministracion.Instance(cnn, disco, proc, idiomaTrad)
         frm.Show()
     End Sub
 
@@ -226,7 +226,7 @@ Public Class frmOpciones
     End Sub
 
     Private Sub cmdPermisosDireccion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPermisosDireccion.Click, Button3.Click
-        Dim frm As frmPermisosDireccion = frmPermisosDireccion.Instance(cnn, disco, proc, idiomaTrad)
+        Dim frm As frmPermisosAdministracion = frmPermisosAdministracion.Instance(cnn, disco, proc, idiomaTrad)
         frm.Show()
     End Sub
 

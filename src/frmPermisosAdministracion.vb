@@ -17,8 +17,44 @@ Partial Public Class frmPermisosAdministracion
 
     Private _connection As ConexionNet
     Private _storedText As String
+    ''' <summary>
+    ''' Holds the one open copy of the form. It is cleared in FormClosing, so the next Instance call
+    ''' builds a new form.
+    ''' </summary>
+    Private Shared _Instance As frmPermisosAdministracion
 
-    Private Sub CargarValoresIniciales(sender As Object, e As EventArgs)
+    Sub New(ByVal conexion As OleDbConnection, ByVal disco As String, ByVal proc As String, ByVal idiomaTrad As String)
+        _oleDbConnection = conexion
+        _colorHelper = New ColorearNet(conexion, disco, proc, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name & "," & Me.GetType().ToString)
+        _employeePermissions = CodigosLicencia(conexion)
+        ' The terminal's salon and terminal codes; with no row for it both stay Nothing.
+        Dim lector As DataTableReader = New ConexionNet(conexion).ConsultaBD_DataTableReader("SELECT salon, terminal FROM permisos_cajas WHERE disco = ? AND procesador = ?", disco, proc)
+        If lector.Read() Then
+            _salonCode = CStr(lector("salon"))
+            _terminalCode = CStr(lector("terminal"))
+        End If
+        lector.Close()
+        InitializeComponent()
+    End Sub
+
+    Public Shared ReadOnly Property Instance(ByVal conexion As OleDbConnection, ByVal disco As String, ByVal proc As String, ByVal idiomaTrad As String) As frmPermisosAdministracion
+        Get
+            ' When a copy is already open, the arguments are ignored and that copy is only brought
+            ' to the front.
+            If _Instance Is Nothing Then
+                _Instance = New frmPermisosAdministracion(conexion, disco, proc, idiomaTrad)
+            Else
+                _Instance.Activate()
+            End If
+            Return _Instance
+        End Get
+    End Property
+
+    Private Sub frmPermisosAdministracion_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        _Instance = Nothing
+    End Sub
+
+    Private Sub CargarValoresIniciales(sender As Object, e As EventArgs) Handles Me.Load
         ' The connection must exist before PantallaInicial runs, because every query in
         ' CargarDatosPermisosEmpleados goes through _connection. _oleDbConnection and _colorHelper
         ' must be assigned before this handler fires.
