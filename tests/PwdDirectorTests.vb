@@ -1,0 +1,20 @@
+Imports Permisos
+
+Public Class PwdDirectorTests
+    Inherits Base
+
+    <Fact>
+    Public Sub AceptaLaClaveDelDirectorYRechazaOtra()
+        Conexion().GrabacionBD("INSERT INTO USUARIOS VALUES ('otra', 1), ('clave-dir', 525)")
+        Dim dialogo = frmPwdDirector.Instance(Conexion()._conexion, Disco, Proc, "", New Point(0, 0), New Size(800, 600))
+        dialogo.Show()
+
+        dialogo.txtPW.Text = "otra"
+        Assert.Contains("Acceso Denegado", ClicConMensaje(dialogo.cmd_Aceptar))
+        Assert.Equal(DialogResult.None, dialogo.DialogResult)
+
+        dialogo.txtPW.Text = "clave-dir"
+        Clic(dialogo.cmd_Aceptar)
+        Assert.Equal(DialogResult.OK, dialogo.DialogResult)
+    End Sub
+End Class
