@@ -11,4 +11,10 @@ packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages:
 cp -r "$packages/xunit.runner.console/2.9.3/tools/net48/." "$out/"
 db_start
 export MONO_IOMAP=all
-xvfb-run -a -s "-screen 0 1024x768x24" mono "$out/xunit.console.exe" "$out/Tests.dll" -parallel none "$@"
+set +e
+xvfb-run -a -s "-screen 0 1024x768x24" mono "$out/xunit.console.exe" "$out/Tests.dll" -parallel none "$@" | tee "$out/salida.txt"
+status=${PIPESTATUS[0]}
+set -e
+# The runner's totals as the plain closing line "N passed, N failed".
+awk '/Total:/ { gsub(",", ""); print $3 - $5 - $7 - $9 " passed, " $5 + $7 " failed" }' "$out/salida.txt"
+exit "$status"
