@@ -241,4 +241,163 @@ Partial Public Class frmPermisosCaja
         txtHelp.Text = Resources.StringResources.DecodeString(25766)
     End Sub
 
+    ''' <summary>
+    ''' Saves a switch's new value, 'S' or 'N', in the column of permisos that
+    ''' CargarDatosPermisosEmpleados reads it from.
+    ''' </summary>
+    Private Sub SaveSwitch(column As String, switch As btnOnOff)
+        _connection.GrabacionBD("UPDATE permisos SET " & column & " = ?", If(switch.Valor, "S", "N"))
+    End Sub
+
+    Private Sub SaveDiners() Handles BtnOnOffComensales.CambiaValor
+        SaveSwitch("pedir_comensales", BtnOnOffComensales)
+    End Sub
+
+    Private Sub SaveSalesWithoutStock() Handles BtnOnOffVentasSinStock.CambiaValor
+        SaveSwitch("ventas_sin_stock", BtnOnOffVentasSinStock)
+    End Sub
+
+    Private Sub SaveDinerAmount() Handles BtnOnOffMostrarImporteComensal.CambiaValor
+        SaveSwitch("mostrar_importe_comensal", BtnOnOffMostrarImporteComensal)
+    End Sub
+
+    Private Sub SaveOrderCountReset() Handles BtnOnOffReiniciarPedidoConteo.CambiaValor
+        SaveSwitch("reiniciar_pedido_conteo", BtnOnOffReiniciarPedidoConteo)
+    End Sub
+
+    Private Sub SaveLinePerProduct() Handles BtnOnOffLineaXproducto.CambiaValor
+        SaveSwitch("linea_por_producto", BtnOnOffLineaXproducto)
+    End Sub
+
+    Private Sub SaveOrderNumber() Handles BtnOnOffNroPedido.CambiaValor
+        SaveSwitch("nro_pedido_virtual", BtnOnOffNroPedido)
+    End Sub
+
+    Private Sub SaveKitchenTicketSplit() Handles BtnOnOffSepararTicketCocina.CambiaValor
+        SaveSwitch("separar_ticket_cocina", BtnOnOffSepararTicketCocina)
+    End Sub
+
+    Private Sub SaveSortByName() Handles BtnOnOffOrdenarNombre.CambiaValor
+        SaveSwitch("ordenar_por_nombre", BtnOnOffOrdenarNombre)
+    End Sub
+
+    Private Sub SaveSortByPosition() Handles BtnOnOffOrdenarPosicion.CambiaValor
+        SaveSwitch("ordenar_por_posicion", BtnOnOffOrdenarPosicion)
+    End Sub
+
+    Private Sub SaveReservationConfirmation() Handles btnConfirmacionReserva.CambiaValor
+        SaveSwitch("confirmacion_reserva", btnConfirmacionReserva)
+    End Sub
+
+    Private Sub SaveCustomerDisplay() Handles btnActivarVisor.CambiaValor
+        SaveSwitch("activar_visor", btnActivarVisor)
+    End Sub
+
+    Private Sub SaveReservations() Handles btnActivarReservas.CambiaValor
+        SaveSwitch("activar_reservas", btnActivarReservas)
+    End Sub
+
+    Private Sub SavePhoneOrders() Handles btnActivarPTelefonico.CambiaValor
+        SaveSwitch("activar_ptelefonico", btnActivarPTelefonico)
+    End Sub
+
+    Private Sub SaveSalons() Handles bt_utilizarsalones.CambiaValor
+        SaveSwitch("utilizar_salones", bt_utilizarsalones)
+    End Sub
+
+    Private Sub SaveEmployeePassword() Handles btnPedirPwdEmpEntrar.CambiaValor
+        SaveSwitch("pedir_pwd_emp_entrar", btnPedirPwdEmpEntrar)
+    End Sub
+
+    ''' <summary>
+    ''' Only the clicked button of a row stays highlighted, because all three get the default
+    ''' background before it gets the focus colour. Its Tag is stored as the row's choice.
+    ''' </summary>
+    Private Sub ChooseInRow(column As String, chosen As Button, ParamArray row() As Button)
+        For Each button As Button In row
+            button.BackColor = _colorizer.ObtenercolorFondoBoton
+        Next
+        chosen.BackColor = _colorizer.ObtenerColor_Foco
+        _connection.GrabacionBD("UPDATE permisos SET " & column & " = ?", chosen.Tag)
+    End Sub
+
+    Private Sub ChooseTicket(sender As Object, e As EventArgs) Handles btnTicket1.Click, btnTicket2.Click, btnTicket3.Click
+        ChooseInRow("ticket_app", sender, btnTicket1, btnTicket2, btnTicket3)
+    End Sub
+
+    Private Sub ChoosePreticket(sender As Object, e As EventArgs) Handles btnPreticket1.Click, btnPreticket2.Click, btnPreticket3.Click
+        ChooseInRow("preticket_app", sender, btnPreticket1, btnPreticket2, btnPreticket3)
+    End Sub
+
+    Private Sub ChooseKitchen(sender As Object, e As EventArgs) Handles btnCocina1.Click, btnCocina2.Click, btnCocina3.Click
+        ChooseInRow("cocina_separada", sender, btnCocina1, btnCocina2, btnCocina3)
+    End Sub
+
+    Private Sub ChooseBar(sender As Object, e As EventArgs) Handles btnBarra1.Click, btnBarra2.Click, btnBarra3.Click
+        ChooseInRow("barra_separada", sender, btnBarra1, btnBarra2, btnBarra3)
+    End Sub
+
+    Private Sub ShowDinersHelp(sender As Object, e As MouseEventArgs) Handles Label1.MouseMove
+        txtHelp.Text = "Pide la cantidad de comensales al elegir el número de mesa."
+    End Sub
+
+    Private Sub ShowSalesWithoutStockHelp(sender As Object, e As MouseEventArgs) Handles Label2.MouseMove
+        txtHelp.Text = "Permite vender productos aunque no tengan existencias."
+    End Sub
+
+    Private Sub ShowDinerAmountHelp(sender As Object, e As MouseEventArgs) Handles Label4.MouseMove
+        txtHelp.Text = "Muestra el importe total en la pantalla de selección de comensal."
+    End Sub
+
+    Private Sub ShowOrderCountResetHelp(sender As Object, e As MouseEventArgs) Handles Label6.MouseMove
+        txtHelp.Text = "Al cerrar el día, reinicia el conteo general de pedidos."
+    End Sub
+
+    Private Sub ShowLinePerProductHelp(sender As Object, e As MouseEventArgs) Handles Label8.MouseMove
+        txtHelp.Text = "Imprime cada producto en su propia línea del ticket."
+    End Sub
+
+    Private Sub ShowOrderNumberHelp(sender As Object, e As MouseEventArgs) Handles Label9.MouseMove
+        txtHelp.Text = "Muestra el número de pedido virtual."
+    End Sub
+
+    Private Sub ShowKitchenTicketSplitHelp(sender As Object, e As MouseEventArgs) Handles Label11.MouseMove
+        txtHelp.Text = "Separa el número de pedido en el ticket de cocina y en el del cliente, e imprime el código de barras."
+    End Sub
+
+    Private Sub ShowSortByNameHelp(sender As Object, e As MouseEventArgs) Handles Label12.MouseMove
+        txtHelp.Text = "Ordena los procesos alfabéticamente."
+    End Sub
+
+    Private Sub ShowSortByPositionHelp(sender As Object, e As MouseEventArgs) Handles Label14.MouseMove
+        txtHelp.Text = "Ordena los procesos según su posición en el salón."
+    End Sub
+
+    Private Sub ShowSalonsHelp(sender As Object, e As MouseEventArgs) Handles Lblutilizarsalones.MouseMove, bt_utilizarsalones.MouseMove
+        txtHelp.Text = "Permite trabajar con varios salones."
+    End Sub
+
+    Private Sub ShowReservationConfirmationHelp(sender As Object, e As MouseEventArgs) Handles lblConfirmacionReserva.MouseMove, btnConfirmacionReserva.MouseMove
+        txtHelp.Text = "Imprime una confirmación de cada reserva."
+    End Sub
+
+    Private Sub ShowEmployeePasswordHelp(sender As Object, e As MouseEventArgs) Handles lblPedirPwdEmpEntrar.MouseMove, btnPedirPwdEmpEntrar.MouseMove
+        txtHelp.Text = "Pide la contraseña al empleado cuando entra."
+    End Sub
+
+    Private Sub ShowTicketHelp(sender As Object, e As MouseEventArgs) Handles lblTicket1.MouseMove, btnTicket1.MouseMove, btnTicket2.MouseMove, btnTicket3.MouseMove
+        txtHelp.Text = "Elige si se imprimen los tickets de la App."
+    End Sub
+
+    Private Sub ShowPreticketHelp(sender As Object, e As MouseEventArgs) Handles lblPreticket1.MouseMove, btnPreticket1.MouseMove, btnPreticket2.MouseMove, btnPreticket3.MouseMove
+        txtHelp.Text = "Elige si se imprime la precuenta de la App."
+    End Sub
+
+    Private Sub ShowSeparateBarHelp(sender As Object, e As MouseEventArgs) Handles Label13.MouseMove, btnCocina1.MouseMove, btnCocina2.MouseMove, btnCocina3.MouseMove
+        txtHelp.Text = "Elige si se usa la barra separada sin tarjeta libre."
+    End Sub
+
+    Private Sub bt_saliropciones_Click(sender As Object, e As EventArgs) Handles bt_saliropciones.Click
+        Close()
+    End Sub
 End Class
