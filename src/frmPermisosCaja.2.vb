@@ -241,100 +241,80 @@ Partial Public Class frmPermisosCaja
         txtHelp.Text = Resources.StringResources.DecodeString(25766)
     End Sub
 
-    ''' <summary>
-    ''' Saves a switch's new value, 'S' or 'N', in the column of permisos that
-    ''' CargarDatosPermisosEmpleados reads it from.
-    ''' </summary>
-    Private Sub SaveSwitch(column As String, switch As btnOnOff)
-        _connection.GrabacionBD("UPDATE permisos SET " & column & " = ?", If(switch.Valor, "S", "N"))
-    End Sub
-
     Private Sub SaveDiners() Handles BtnOnOffComensales.CambiaValor
-        SaveSwitch("pedir_comensales", BtnOnOffComensales)
+        GuardarInterruptor(_connection, "pedir_comensales", BtnOnOffComensales)
     End Sub
 
     Private Sub SaveSalesWithoutStock() Handles BtnOnOffVentasSinStock.CambiaValor
-        SaveSwitch("ventas_sin_stock", BtnOnOffVentasSinStock)
+        GuardarInterruptor(_connection, "ventas_sin_stock", BtnOnOffVentasSinStock)
     End Sub
 
     Private Sub SaveDinerAmount() Handles BtnOnOffMostrarImporteComensal.CambiaValor
-        SaveSwitch("mostrar_importe_comensal", BtnOnOffMostrarImporteComensal)
+        GuardarInterruptor(_connection, "mostrar_importe_comensal", BtnOnOffMostrarImporteComensal)
     End Sub
 
     Private Sub SaveOrderCountReset() Handles BtnOnOffReiniciarPedidoConteo.CambiaValor
-        SaveSwitch("reiniciar_pedido_conteo", BtnOnOffReiniciarPedidoConteo)
+        GuardarInterruptor(_connection, "reiniciar_pedido_conteo", BtnOnOffReiniciarPedidoConteo)
     End Sub
 
     Private Sub SaveLinePerProduct() Handles BtnOnOffLineaXproducto.CambiaValor
-        SaveSwitch("linea_por_producto", BtnOnOffLineaXproducto)
+        GuardarInterruptor(_connection, "linea_por_producto", BtnOnOffLineaXproducto)
     End Sub
 
     Private Sub SaveOrderNumber() Handles BtnOnOffNroPedido.CambiaValor
-        SaveSwitch("nro_pedido_virtual", BtnOnOffNroPedido)
+        GuardarInterruptor(_connection, "nro_pedido_virtual", BtnOnOffNroPedido)
     End Sub
 
     Private Sub SaveKitchenTicketSplit() Handles BtnOnOffSepararTicketCocina.CambiaValor
-        SaveSwitch("separar_ticket_cocina", BtnOnOffSepararTicketCocina)
+        GuardarInterruptor(_connection, "separar_ticket_cocina", BtnOnOffSepararTicketCocina)
     End Sub
 
     Private Sub SaveSortByName() Handles BtnOnOffOrdenarNombre.CambiaValor
-        SaveSwitch("ordenar_por_nombre", BtnOnOffOrdenarNombre)
+        GuardarInterruptor(_connection, "ordenar_por_nombre", BtnOnOffOrdenarNombre)
     End Sub
 
     Private Sub SaveSortByPosition() Handles BtnOnOffOrdenarPosicion.CambiaValor
-        SaveSwitch("ordenar_por_posicion", BtnOnOffOrdenarPosicion)
+        GuardarInterruptor(_connection, "ordenar_por_posicion", BtnOnOffOrdenarPosicion)
     End Sub
 
     Private Sub SaveReservationConfirmation() Handles btnConfirmacionReserva.CambiaValor
-        SaveSwitch("confirmacion_reserva", btnConfirmacionReserva)
+        GuardarInterruptor(_connection, "confirmacion_reserva", btnConfirmacionReserva)
     End Sub
 
     Private Sub SaveCustomerDisplay() Handles btnActivarVisor.CambiaValor
-        SaveSwitch("activar_visor", btnActivarVisor)
+        GuardarInterruptor(_connection, "activar_visor", btnActivarVisor)
     End Sub
 
     Private Sub SaveReservations() Handles btnActivarReservas.CambiaValor
-        SaveSwitch("activar_reservas", btnActivarReservas)
+        GuardarInterruptor(_connection, "activar_reservas", btnActivarReservas)
     End Sub
 
     Private Sub SavePhoneOrders() Handles btnActivarPTelefonico.CambiaValor
-        SaveSwitch("activar_ptelefonico", btnActivarPTelefonico)
+        GuardarInterruptor(_connection, "activar_ptelefonico", btnActivarPTelefonico)
     End Sub
 
     Private Sub SaveSalons() Handles bt_utilizarsalones.CambiaValor
-        SaveSwitch("utilizar_salones", bt_utilizarsalones)
+        GuardarInterruptor(_connection, "utilizar_salones", bt_utilizarsalones)
     End Sub
 
     Private Sub SaveEmployeePassword() Handles btnPedirPwdEmpEntrar.CambiaValor
-        SaveSwitch("pedir_pwd_emp_entrar", btnPedirPwdEmpEntrar)
-    End Sub
-
-    ''' <summary>
-    ''' Only the clicked button of a row stays highlighted, because all three get the default
-    ''' background before it gets the focus colour. Its Tag is stored as the row's choice.
-    ''' </summary>
-    Private Sub ChooseInRow(column As String, chosen As Button, ParamArray row() As Button)
-        For Each button As Button In row
-            button.BackColor = _colorizer.ObtenercolorFondoBoton
-        Next
-        chosen.BackColor = _colorizer.ObtenerColor_Foco
-        _connection.GrabacionBD("UPDATE permisos SET " & column & " = ?", chosen.Tag)
+        GuardarInterruptor(_connection, "pedir_pwd_emp_entrar", btnPedirPwdEmpEntrar)
     End Sub
 
     Private Sub ChooseTicket(sender As Object, e As EventArgs) Handles btnTicket1.Click, btnTicket2.Click, btnTicket3.Click
-        ChooseInRow("ticket_app", sender, btnTicket1, btnTicket2, btnTicket3)
+        ElegirEnFila(_connection, _colorizer, "ticket_app", sender, btnTicket1, btnTicket2, btnTicket3)
     End Sub
 
     Private Sub ChoosePreticket(sender As Object, e As EventArgs) Handles btnPreticket1.Click, btnPreticket2.Click, btnPreticket3.Click
-        ChooseInRow("preticket_app", sender, btnPreticket1, btnPreticket2, btnPreticket3)
+        ElegirEnFila(_connection, _colorizer, "preticket_app", sender, btnPreticket1, btnPreticket2, btnPreticket3)
     End Sub
 
     Private Sub ChooseKitchen(sender As Object, e As EventArgs) Handles btnCocina1.Click, btnCocina2.Click, btnCocina3.Click
-        ChooseInRow("cocina_separada", sender, btnCocina1, btnCocina2, btnCocina3)
+        ElegirEnFila(_connection, _colorizer, "cocina_separada", sender, btnCocina1, btnCocina2, btnCocina3)
     End Sub
 
     Private Sub ChooseBar(sender As Object, e As EventArgs) Handles btnBarra1.Click, btnBarra2.Click, btnBarra3.Click
-        ChooseInRow("barra_separada", sender, btnBarra1, btnBarra2, btnBarra3)
+        ElegirEnFila(_connection, _colorizer, "barra_separada", sender, btnBarra1, btnBarra2, btnBarra3)
     End Sub
 
     Private Sub ShowDinersHelp(sender As Object, e As MouseEventArgs) Handles Label1.MouseMove
