@@ -10,9 +10,12 @@ Public Module Ayudas
     Public Const Proc As String = "CPU-PRUEBA"
     Public ReadOnly Foco As Color = ColorTranslator.FromHtml("#FFC000")
 
-    ''' <summary>The main connection, opened as the program opens it.</summary>
+    Private _conexion As ConexionNet
+
+    ''' <summary>The main connection, opened once as the program opens it, and shared by the tests.</summary>
     Public Function Conexion() As ConexionNet
-        Return ConexionNet.AbrirConexion()
+        If _conexion Is Nothing Then _conexion = ConexionNet.AbrirConexion()
+        Return _conexion
     End Function
 
     ''' <summary>Empties every table and lays the test terminal's rows anew.</summary>
@@ -51,6 +54,28 @@ Public Module Ayudas
         End Try
         Return errores
     End Function
+
+    Public Function Buscar(Of T As Control)(formulario As Form, nombre As String) As T
+        Return CType(formulario.Controls.Find(nombre, True).Single(), T)
+    End Function
+
+    ''' <summary>
+    ''' Moves the mouse over each control of each group ("label control ..."): the controls of a
+    ''' group show one help text, not empty, and each group its own.
+    ''' </summary>
+    Public Sub ComprobarAyudas(formulario As Form, ayuda As TextBox, ParamArray grupos() As String)
+        Dim textos As New List(Of String)
+        For Each grupo In grupos
+            Dim vistos = grupo.Split(" "c).Select(Function(nombre)
+                                                      ayuda.Text = ""
+                                                      MoverRaton(Buscar(Of Control)(formulario, nombre))
+                                                      Return ayuda.Text
+                                                  End Function).Distinct().ToList()
+            Assert.NotEqual("", Assert.Single(vistos))
+            textos.Add(vistos(0))
+        Next
+        Assert.Equal(textos.Count, textos.Distinct().Count())
+    End Sub
 
     Public Sub Clic(control As Control)
         Invocar(control, "OnClick", EventArgs.Empty)

@@ -44,10 +44,6 @@ Public Class CajaTests
         Return Application.OpenForms.OfType(Of frmPermisosCaja).Single()
     End Function
 
-    Private Shared Function Buscar(Of T As Control)(formulario As Form, nombre As String) As T
-        Return CType(formulario.Controls.Find(nombre, True).Single(), T)
-    End Function
-
     <Theory>
     <InlineData("BtnOnOffComensales", "pedir_comensales")>
     <InlineData("BtnOnOffVentasSinStock", "ventas_sin_stock")>
@@ -118,27 +114,14 @@ Public Class CajaTests
         Assert.Equal("N", Leer("SELECT cortes_programados FROM permisos_cajas"))
     End Sub
 
-    ''' <summary>A label and its own controls show one help text, and each option its own.</summary>
     <Fact>
     Public Sub CadaEtiquetaMuestraLaAyudaDeSuOpcion()
         Dim caja = AbrirDesdeElMenu()
-        Dim grupos = {"Label1", "Label2", "Label4", "Label6", "Label8", "Label9", "Label11", "Label12", "Label14",
-                      "Lblutilizarsalones bt_utilizarsalones", "lblConfirmacionReserva btnConfirmacionReserva",
-                      "lblPedirPwdEmpEntrar btnPedirPwdEmpEntrar", "lblTicket1 btnTicket1 btnTicket2 btnTicket3",
-                      "lblPreticket1 btnPreticket1 btnPreticket2 btnPreticket3", "Label13 btnCocina1 btnCocina2 btnCocina3"}
-        Dim textos As New List(Of String)
-
-        For Each grupo In grupos
-            Dim vistos = grupo.Split(" "c).Select(Function(nombre)
-                                                      caja.txtHelp.Text = ""
-                                                      MoverRaton(Buscar(Of Control)(caja, nombre))
-                                                      Return caja.txtHelp.Text
-                                                  End Function).Distinct().ToList()
-            Assert.NotEqual("", Assert.Single(vistos))
-            textos.Add(vistos(0))
-        Next
-
-        Assert.Equal(textos.Count, textos.Distinct().Count())
+        ComprobarAyudas(caja, caja.txtHelp,
+                        "Label1", "Label2", "Label4", "Label6", "Label8", "Label9", "Label11", "Label12", "Label14",
+                        "Lblutilizarsalones bt_utilizarsalones", "lblConfirmacionReserva btnConfirmacionReserva",
+                        "lblPedirPwdEmpEntrar btnPedirPwdEmpEntrar", "lblTicket1 btnTicket1 btnTicket2 btnTicket3",
+                        "lblPreticket1 btnPreticket1 btnPreticket2 btnPreticket3", "Label13 btnCocina1 btnCocina2 btnCocina3")
     End Sub
 
     <Fact>
