@@ -41,7 +41,18 @@ CREATE TABLE permisos (
   ticket_app VARCHAR(3) NOT NULL DEFAULT 'S/T',
   preticket_app VARCHAR(3) NOT NULL DEFAULT 'S/T',
   cocina_separada VARCHAR(3) NOT NULL DEFAULT 'S/T',
-  barra_separada VARCHAR(3) NOT NULL DEFAULT 'S/T'
+  barra_separada VARCHAR(3) NOT NULL DEFAULT 'S/T',
+  pedir_pwd_entrar CHAR(1) NOT NULL DEFAULT 'N',
+  activar_pwd_cajetin CHAR(1) NOT NULL DEFAULT 'N',
+  pedir_clave_gerencia CHAR(1) NOT NULL DEFAULT 'N',
+  pedir_contrasena CHAR(1) NOT NULL DEFAULT 'N',
+  pedir_empleado CHAR(1) NOT NULL DEFAULT 'N',
+  email_cierre CHAR(1) NOT NULL DEFAULT 'N',
+  activar_propina CHAR(1) NOT NULL DEFAULT 'N',
+  pedir_empleado_inactividad CHAR(1) NOT NULL DEFAULT 'N',
+  cierre_caja CHAR(1) NOT NULL DEFAULT 'N',
+  inicio_ticket_caja VARCHAR(3) NULL,
+  inicio_ticket_restaurante VARCHAR(3) NULL
 );
 INSERT INTO permisos () VALUES ();
 
@@ -53,6 +64,11 @@ CREATE TABLE permisos_cajas (
   disco VARCHAR(100) NOT NULL,
   procesador VARCHAR(100) NOT NULL,
   cortes_programados CHAR(1) NOT NULL DEFAULT 'N',
+  utilizar_salones CHAR(1) NOT NULL DEFAULT 'N',
+  pedir_empleado_caja CHAR(1) NOT NULL DEFAULT 'N',
+  activar_ptelefonico CHAR(1) NOT NULL DEFAULT 'N',
+  activar_reservas CHAR(1) NOT NULL DEFAULT 'N',
+  activar_visor CHAR(1) NOT NULL DEFAULT 'N',
   PRIMARY KEY (salon, terminal)
 );
 
