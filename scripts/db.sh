@@ -34,3 +34,16 @@ db_stop() {
   kill "$DB_PID" 2>/dev/null && wait "$DB_PID" 2>/dev/null
   rm -rf "$DB_DIR"
 }
+
+# Loads the sample terminal's rows and runs a program of the project with Mono on $DISPLAY, or under
+# Xvfb where there is none.
+run_sample() {
+  db_sql gestion < src/Datos/ejemplo.sql
+  db_sql gestion < stubs/ejemplo.sql
+  export MONO_IOMAP=all
+  if [ -n "${DISPLAY:-}" ]; then
+    mono "$1"
+  else
+    xvfb-run -a -s "-screen 0 1024x768x24" mono "$1"
+  fi
+}

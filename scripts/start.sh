@@ -6,11 +6,4 @@ cd "$(dirname "$0")/.."
 source scripts/db.sh
 dotnet build src/Permisos.vbproj -nologo -v q
 db_start
-db_sql gestion < src/Datos/ejemplo.sql
-db_sql gestion < stubs/ejemplo.sql
-export MONO_IOMAP=all
-if [ -n "${DISPLAY:-}" ]; then
-  mono src/bin/Debug/net48/Permisos.exe
-else
-  xvfb-run -a -s "-screen 0 1024x768x24" mono src/bin/Debug/net48/Permisos.exe
-fi
+run_sample src/bin/Debug/net48/Permisos.exe

@@ -94,8 +94,8 @@ Public Module Ayudas
     End Sub
 
     ''' <summary>
-    ''' Clicks the control and answers the message box that the click opens; gives the box's text,
-    ''' or Nothing when none opened.
+    ''' Clicks the control and answers the message box that the click opens; gives the box's
+    ''' caption, or Nothing when none opened.
     ''' </summary>
     Public Function ClicConMensaje(control As Control) As String
         Dim texto As String = Nothing
@@ -103,7 +103,7 @@ Public Module Ayudas
         AddHandler reloj.Tick, Sub()
                                    For Each abierto As Form In Application.OpenForms.Cast(Of Form).ToList()
                                        If abierto.GetType().Name.Contains("MessageBox") Then
-                                           texto = String.Join(" ", abierto.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " & abierto.Text
+                                           texto = abierto.Text
                                            abierto.Close()
                                        End If
                                    Next
