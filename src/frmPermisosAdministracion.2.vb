@@ -235,8 +235,8 @@ Partial Public Class frmPermisosAdministracion
     End Sub
     ''' <summary>
     ''' If the query returns at least one row, one more statement is written. If it returns none,
-    ''' the user is told and the switch is set back to off. The statements already written in
-    ''' SaveProgramCutSetting are not undone here.
+    ''' the user is told, the switch is set back to off and the option is saved off through
+    ''' SaveProgramCutSetting's off path.
     ''' </summary>
     Private Sub CheckProgramCutRecord()
         Dim rd3 As DataTableReader
@@ -249,6 +249,7 @@ Partial Public Class frmPermisosAdministracion
             MsgBox(StringResources.DecodeString(23460), MsgBoxStyle.Information, StringResources.DecodeString(23694))
             ' Resetting Valor here keeps the switch in step with what the user was just told.
             BtnCortePrograma.Valor = False
+            SaveProgramCutSetting()
         End If
 
         ' The reader is closed on both paths. If a call above throws, this line does not run.

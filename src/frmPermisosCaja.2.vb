@@ -200,7 +200,7 @@ Partial Public Class frmPermisosCaja
 
     ''' <summary>
     ''' Activation is kept only when Cortes_Programados holds at least one row. With an empty table
-    ''' the user gets a message instead and the switch is put back off.
+    ''' the user gets a message instead and the switch is put back off and saved off.
     ''' </summary>
     Private Sub VerifyCutRecord()
         Dim drres As DataTableReader = _connection.ConsultaBD_DataTableReader("SELECT * FROM Cortes_Programados")
@@ -210,9 +210,10 @@ Partial Public Class frmPermisosCaja
             Dim regmodificados As Integer = _connection.GrabacionBD("UPDATE Cortes_Programados SET BajaCliente = 'N' ")
         Else
             Dim Msgresul As MsgBoxResult = MsgBox("No se puede activar los cortes programados desde permisos. Hay que crearlos desde 'Cortes Programados'", MsgBoxStyle.Information, "Cortes Programados")
-            ' This method does not undo the 'S' that RunProgramCut already wrote to permisos. Only
-            ' the switch value is reset here.
+            ' The switch goes back off, and its off path saves 'N' over the 'S' that RunProgramCut
+            ' wrote.
             BtnCortePrograma.Valor = False
+            RunProgramCut()
         End If
         drres.Close()
     End Sub

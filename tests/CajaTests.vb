@@ -95,6 +95,7 @@ Public Class CajaTests
 
         Assert.Contains("Cortes Programados", ClicConMensaje(caja.BtnCortePrograma))
         Assert.False(caja.BtnCortePrograma.Valor)
+        Assert.Equal("N", Leer("SELECT cortes_programados FROM permisos"))
     End Sub
 
     <Fact>
