@@ -78,7 +78,7 @@ Public Class frmPwdDirector
 
     Private Sub cmd_Aceptar_Click(sender As Object, e As EventArgs) Handles cmd_Aceptar.Click
 
-        If txtPW.Tag = txtPW.Text Then
+        If txtPW.Tag <> "" AndAlso txtPW.Tag = txtPW.Text Then
             'Oculto y Cierro el formulario de password Director
             DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
