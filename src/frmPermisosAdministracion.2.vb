@@ -108,7 +108,7 @@ Partial Public Class frmPermisosAdministracion
                 System.IO.File.Copy(Application.StartupPath + StringResources.DecodeString(21003), Application.StartupPath + StringResources.DecodeString(20970))
             End If
             ' This branch starts the program without keeping the returned process ID.
-            Shell(Application.StartupPath + StringResources.DecodeString(20528), AppWinStyle.MinimizedFocus)
+            Shell(Application.StartupPath + StringResources.DecodeString(20970), AppWinStyle.MinimizedFocus)
 
         ElseIf System.IO.File.Exists(Application.StartupPath + StringResources.DecodeString(21042)) Then
 

@@ -97,6 +97,35 @@ Public Class AdministracionTests
                         "lblTicket1 btnTicket1 btnTicket2 btnTicket3", "lblPreticket1 btnPreticket1 btnPreticket2 btnPreticket3")
     End Sub
 
+    ''' <summary>
+    ''' The fifth file set, with no staged copy: the live file is staged, the new one is copied in as
+    ''' the live one, and that one is started.
+    ''' </summary>
+    <Fact>
+    Public Sub ElQuintoEnlaceArrancaElProgramaQueAcabaDeCopiar()
+        Dim ruta = Function(n As Integer) Application.StartupPath & StringResources.DecodeString(n)
+        Dim arrancado = IO.Path.Combine(IO.Path.GetTempPath(), "enlace-arrancado")
+        IO.File.Delete(arrancado)
+        IO.File.WriteAllText(ruta(20898), "")
+        IO.File.WriteAllText(ruta(20970), "")
+        IO.File.WriteAllText(ruta(21003), "#!/bin/sh" & vbLf & "touch " & arrancado & vbLf)
+        Diagnostics.Process.Start("chmod", "+x """ & ruta(21003) & """").WaitForExit()
+        Try
+            frmPermisosAdministracion.Instance(Conexion()._conexion, Disco, Proc, "").CambiarEnlace()
+
+            For espera = 1 To 50
+                If IO.File.Exists(arrancado) Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.True(IO.File.Exists(arrancado))
+        Finally
+            For Each n In {20898, 20931, 20970, 21003}
+                IO.File.Delete(ruta(n))
+            Next
+            IO.File.Delete(arrancado)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub SalirCierraLaPantalla()
         Clic(Abrir().bt_saliropciones)
