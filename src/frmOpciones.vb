@@ -149,12 +149,9 @@ Public Class frmOpciones
                 myStream = openFileDialog1.FileName
                 If myStream.Length > 0 Then
                     cad = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & myStream
-                    cnn = New OleDb.OleDbConnection(cad)
-                    Try
-                        cnn.Open()
-
-                    Catch ex As Exception
-                    End Try
+                    Dim cnnElegida As New OleDb.OleDbConnection(cad)
+                    cnnElegida.Open()
+                    cnn = cnnElegida
                 Else
 
                 End If

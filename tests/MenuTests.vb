@@ -39,6 +39,41 @@ Public Class MenuTests
     End Sub
 
     ''' <summary>
+    ''' A chosen database file that can't be opened gets the message, and the menu keeps its
+    ''' connection.
+    ''' </summary>
+    <Fact>
+    Public Sub UnaBaseDeDatosQueNoSeAbreDaElMensajeYSeConservaLaConexion()
+        Dim archivo = IO.Path.Combine(IO.Path.GetTempPath(), "SINBASE.mdb")
+        IO.File.WriteAllText(archivo, "")
+        Dim menu As New frmOpciones()
+        Dim mensaje As Form = Nothing
+        Dim reloj As New Timer With {.Interval = 200}
+        AddHandler reloj.Tick, Sub()
+                                   For Each abierto As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       Dim controles = abierto.Controls.Cast(Of Control)
+                                       If abierto.GetType().Name.Contains("MessageBox") Then
+                                           mensaje = abierto
+                                           abierto.Close()
+                                       ElseIf abierto.GetType().Name = "DialogForm" Then
+                                           controles.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = archivo
+                                           controles.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+                                       End If
+                                   Next
+                               End Sub
+        reloj.Start()
+        Try
+            GetType(frmOpciones).GetMethod("CambiarBaseDeDatos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, Nothing)
+        Finally
+            reloj.Dispose()
+            IO.File.Delete(archivo)
+        End Try
+
+        Assert.NotNull(mensaje)
+        Assert.Equal("GESTION", menu.obtenerNombreBD())
+    End Sub
+
+    ''' <summary>
     ''' The four buttons open one copy of frmPermisosAdministracion; its Load runs once and stops at
     ''' its first hidden query.
     ''' </summary>
