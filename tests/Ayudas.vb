@@ -93,11 +93,16 @@ Public Module Ayudas
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Clicks the control and answers the message box that the click opens; gives the box's
-    ''' caption, or Nothing when none opened.
-    ''' </summary>
+    ''' <summary>Clicks the control and answers the message box that the click opens, as ConMensaje.</summary>
     Public Function ClicConMensaje(control As Control) As String
+        Return ConMensaje(Sub() Clic(control))
+    End Function
+
+    ''' <summary>
+    ''' Runs the action and answers the message box that it opens; gives the box's caption, or
+    ''' Nothing when none opened.
+    ''' </summary>
+    Public Function ConMensaje(accion As Action) As String
         Dim texto As String = Nothing
         Dim reloj As New Timer With {.Interval = 200}
         AddHandler reloj.Tick, Sub()
@@ -110,7 +115,7 @@ Public Module Ayudas
                                End Sub
         reloj.Start()
         Try
-            Clic(control)
+            accion()
         Finally
             reloj.Dispose()
         End Try

@@ -47,23 +47,18 @@ Public Class MenuTests
         Dim archivo = IO.Path.Combine(IO.Path.GetTempPath(), "SINBASE.mdb")
         IO.File.WriteAllText(archivo, "")
         Dim menu As New frmOpciones()
-        Dim mensaje As Form = Nothing
+        Dim mensaje As String
         Dim reloj As New Timer With {.Interval = 200}
         AddHandler reloj.Tick, Sub()
-                                   For Each abierto As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       Dim controles = abierto.Controls.Cast(Of Control)
-                                       If abierto.GetType().Name.Contains("MessageBox") Then
-                                           mensaje = abierto
-                                           abierto.Close()
-                                       ElseIf abierto.GetType().Name = "DialogForm" Then
-                                           controles.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = archivo
-                                           controles.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
-                                       End If
+                                   For Each dialogo In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "DialogForm").ToList()
+                                       Dim controles = dialogo.Controls.Cast(Of Control)
+                                       controles.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = archivo
+                                       controles.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
                                    Next
                                End Sub
         reloj.Start()
         Try
-            GetType(frmOpciones).GetMethod("CambiarBaseDeDatos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, Nothing)
+            mensaje = ConMensaje(Sub() GetType(frmOpciones).GetMethod("CambiarBaseDeDatos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, Nothing))
         Finally
             reloj.Dispose()
             IO.File.Delete(archivo)
