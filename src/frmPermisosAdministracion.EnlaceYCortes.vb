@@ -183,21 +183,21 @@ Partial Public Class frmPermisosAdministracion
     ''' MouseMove fires on every pointer movement over the label, so the same text is assigned over
     ''' and over. These handlers only set the text and never clear it.
     ''' </summary>
-    Private Sub ShowHelpOnHover1(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lblPTelefonico.MouseMove
+    Private Sub ShowPhoneOrdersHelp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lblPTelefonico.MouseMove
         txtHelp.Text = StringResources.DecodeString(21658)
     End Sub
 
-    Private Sub ShowHelpOnHover2(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lblPReservas.MouseMove
+    Private Sub ShowReservationsHelp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lblPReservas.MouseMove
         txtHelp.Text = StringResources.DecodeString(21779)
     End Sub
 
-    Private Sub ShowHelpOnHover3(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Label7.MouseMove
+    Private Sub ShowCustomerDisplayHelp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Label7.MouseMove
         txtHelp.Text = StringResources.DecodeString(21898)
     End Sub
     ''' <summary>
     ''' The label and the switch share one handler, so both show the same help text.
     ''' </summary>
-    Private Sub ShowHelpOnHover4(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Label4.MouseMove, btnCierreTotalizado.MouseMove
+    Private Sub ShowTotalizedClosingHelp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Label4.MouseMove, btnCierreTotalizado.MouseMove
         txtHelp.Text = StringResources.DecodeString(22328)
     End Sub
     ''' <summary>
@@ -239,11 +239,11 @@ Partial Public Class frmPermisosAdministracion
     ''' SaveProgramCutSetting's off path.
     ''' </summary>
     Private Sub CheckProgramCutRecord()
-        Dim rd3 As DataTableReader
-        rd3 = _connection.ConsultaBD_DataTableReader(StringResources.DecodeString(23010))
+        Dim lector As DataTableReader
+        lector = _connection.ConsultaBD_DataTableReader(StringResources.DecodeString(23010))
 
         ' Only the first row is read. Any further rows are ignored.
-        If rd3.Read Then
+        If lector.Read Then
             Dim j As Integer = _connection.GrabacionBD(StringResources.DecodeString(23150))
         Else
             MsgBox(StringResources.DecodeString(23460), MsgBoxStyle.Information, StringResources.DecodeString(23694))
@@ -253,7 +253,7 @@ Partial Public Class frmPermisosAdministracion
         End If
 
         ' The reader is closed on both paths. If a call above throws, this line does not run.
-        rd3.Close()
+        lector.Close()
     End Sub
     Private Sub SaveProgramCutOff()
 
@@ -264,7 +264,7 @@ Partial Public Class frmPermisosAdministracion
     ''' <summary>
     ''' Hovering over the scheduled-cut switch or its label shows the same help text.
     ''' </summary>
-    Private Sub ShowHelpOnHover5(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles BtnCortePrograma.MouseMove, Label5.MouseMove
+    Private Sub ShowProgramCutHelp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles BtnCortePrograma.MouseMove, Label5.MouseMove
         txtHelp.Text = StringResources.DecodeString(23955)
     End Sub
 End Class

@@ -21,7 +21,7 @@ Partial Public Class frmPermisosAdministracion
     ''' <summary>
     ''' The help text is reset on every mouse move over the label or its button, not just on entry.
     ''' </summary>
-    Private Sub ShowCashCloseHelp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Label6.MouseMove, btnCierreCiegoParcial.MouseMove
+    Private Sub ShowBlindCashCloseHelp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Label6.MouseMove, btnCierreCiegoParcial.MouseMove
 
         txtHelp.Text = StringResources.DecodeString(24495)
     End Sub
@@ -56,10 +56,10 @@ Partial Public Class frmPermisosAdministracion
             _connection.GrabacionBD(StringResources.DecodeString(25516))
         End If
     End Sub
-    Private Sub ShowSalonPriceHelp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Label8.MouseMove, btnPrecioterminal.MouseMove
+    Private Sub ShowTerminalPriceHelp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Label8.MouseMove, btnPrecioterminal.MouseMove
         txtHelp.Text = StringResources.DecodeString(25766)
     End Sub
-    Private Sub ShowPriceTypeHelp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Label9.MouseMove, btnPrecioSalon.MouseMove
+    Private Sub ShowSalonPriceHelp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Label9.MouseMove, btnPrecioSalon.MouseMove
         txtHelp.Text = StringResources.DecodeString(25766)
     End Sub
     ''' <summary>
@@ -90,7 +90,7 @@ Partial Public Class frmPermisosAdministracion
     Private Sub ShowEmployeeKitchenHelp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lblEmpleadosEnviarCocina.MouseMove
         txtHelp.Text = StringResources.DecodeString(27109)
     End Sub
-    Private Sub ShowKitchenHelp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Label12.MouseMove
+    Private Sub ShowPrintAfterHelp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Label12.MouseMove
         txtHelp.Text = StringResources.DecodeString(14412)
     End Sub
 
@@ -129,7 +129,7 @@ Partial Public Class frmPermisosAdministracion
     ''' Only one kitchen button stays highlighted, because all three get the default background
     ''' before the clicked one gets the focus colour.
     ''' </summary>
-    Private Sub LoadKitchenButtons(sender As Object, e As EventArgs) Handles btnCocina3.Click, btnCocina2.Click, btnCocina1.Click
+    Private Sub ChooseKitchenTicket(sender As Object, e As EventArgs) Handles btnCocina3.Click, btnCocina2.Click, btnCocina1.Click
         btnCocina1.BackColor = _colorHelper.ObtenercolorFondoBoton
         btnCocina2.BackColor = _colorHelper.ObtenercolorFondoBoton
         btnCocina3.BackColor = _colorHelper.ObtenercolorFondoBoton
@@ -141,7 +141,7 @@ Partial Public Class frmPermisosAdministracion
         ' fixed parts of the statement. The first write always runs before it.
         _connection.GrabacionBD(StringResources.DecodeString(28387) & CallByName(sender, StringResources.DecodeString(12993), CallType.Get) & StringResources.DecodeString(13000))
     End Sub
-    Private Sub ShowPrintHelp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles btnCocina3.MouseMove, btnCocina2.MouseMove, btnCocina1.MouseMove, Label13.MouseMove
+    Private Sub ShowKitchenTicketHelp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles btnCocina3.MouseMove, btnCocina2.MouseMove, btnCocina1.MouseMove, Label13.MouseMove
         txtHelp.Text = StringResources.DecodeString(28529)
     End Sub
 

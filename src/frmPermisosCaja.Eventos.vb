@@ -165,19 +165,19 @@ Partial Public Class frmPermisosCaja
     ''' repeatedly. Nothing here clears it when the pointer leaves, so the help for the last hovered
     ''' item stays visible.
     ''' </summary>
-    Private Sub ShowHelpText1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblPTelefonico.MouseMove
+    Private Sub ShowPhoneOrdersHelp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblPTelefonico.MouseMove
         txtHelp.Text = "Permisos para operaciones y consultas en Control Telefónico."
     End Sub
 
-    Private Sub ShowHelpText2(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblPReservas.MouseMove
+    Private Sub ShowReservationsHelp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblPReservas.MouseMove
         txtHelp.Text = "Permisos para operaciones y consultas en Reservas."
     End Sub
 
-    Private Sub ShowHelpText3(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label7.MouseMove
+    Private Sub ShowCustomerDisplayHelp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label7.MouseMove
         txtHelp.Text = "Permisos para operaciones en Contratos."
     End Sub
 
-    Private Sub ShowHelpText4(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ShowQueriesHelp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         txtHelp.Text = "Permisos para realizar consultas."
     End Sub
 
@@ -185,16 +185,16 @@ Partial Public Class frmPermisosCaja
     ''' Runs every time the switch changes value. None of the UPDATE statements have a WHERE clause,
     ''' so each one sets the flag on every row of its table.
     ''' </summary>
-    Private Sub RunProgramCut() Handles BtnCortePrograma.CambiaValor
+    Private Sub SaveProgramCutSetting() Handles BtnCortePrograma.CambiaValor
         If BtnCortePrograma.Valor = False Then
             _connection.GrabacionBD("UPDATE permisos SET cortes_programados = 'N' ")
-            RecordProgramCut()
+            SaveProgramCutOff()
         Else
             _connection.GrabacionBD("UPDATE permisos SET cortes_programados = 'N' ")
             Dim regmodificados As Integer = _connection.GrabacionBD("UPDATE permisos SET cortes_programados = 'S' ")
-            ' At this point permisos already holds 'S'. VerifyCutRecord decides whether the switch
-            ' stays on.
-            VerifyCutRecord()
+            ' At this point permisos already holds 'S'. CheckProgramCutRecord decides whether the
+            ' switch stays on.
+            CheckProgramCutRecord()
         End If
     End Sub
 
@@ -202,7 +202,7 @@ Partial Public Class frmPermisosCaja
     ''' Activation is kept only when Cortes_Programados holds at least one row. With an empty table
     ''' the user gets a message instead and the switch is put back off and saved off.
     ''' </summary>
-    Private Sub VerifyCutRecord()
+    Private Sub CheckProgramCutRecord()
         Dim drres As DataTableReader = _connection.ConsultaBD_DataTableReader("SELECT * FROM Cortes_Programados")
         If drres.Read Then
             ' This clears BajaCliente on every row of Cortes_Programados, not only on the row just
@@ -210,10 +210,10 @@ Partial Public Class frmPermisosCaja
             Dim regmodificados As Integer = _connection.GrabacionBD("UPDATE Cortes_Programados SET BajaCliente = 'N' ")
         Else
             Dim Msgresul As MsgBoxResult = MsgBox("No se puede activar los cortes programados desde permisos. Hay que crearlos desde 'Cortes Programados'", MsgBoxStyle.Information, "Cortes Programados")
-            ' The switch goes back off, and its off path saves 'N' over the 'S' that RunProgramCut
-            ' wrote.
+            ' The switch goes back off, and its off path saves 'N' over the 'S' that
+            ' SaveProgramCutSetting wrote.
             BtnCortePrograma.Valor = False
-            RunProgramCut()
+            SaveProgramCutSetting()
         End If
         drres.Close()
     End Sub
@@ -222,7 +222,7 @@ Partial Public Class frmPermisosCaja
     ''' Called when the switch is turned off. It clears the flag on every row of permisos_cajas as
     ''' well as on permisos.
     ''' </summary>
-    Private Sub RecordProgramCut()
+    Private Sub SaveProgramCutOff()
         Dim regmodificados As Integer = _connection.GrabacionBD("UPDATE permisos_cajas SET cortes_programados = 'N' ")
     End Sub
 
@@ -230,15 +230,15 @@ Partial Public Class frmPermisosCaja
     ''' The switch and Label5 share this text, so hovering over either one lists the options that
     ''' scheduled cut-offs require.
     ''' </summary>
-    Private Sub ShowHelpText5(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BtnCortePrograma.MouseMove, Label5.MouseMove
+    Private Sub ShowProgramCutHelp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BtnCortePrograma.MouseMove, Label5.MouseMove
         txtHelp.Text = "Cortes programados: Las siguientes opciones es necesario tenerlas marcadas: <Servicios a dar de baja>, <Permiso cortes> Y <Cortes Completos>"
     End Sub
 
-    Private Sub ShowHelpText6(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ShowBlindCashCloseHelp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         txtHelp.Text = Resources.StringResources.DecodeString(24495)
     End Sub
 
-    Private Sub ShowHelpText7(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ShowPriceHelp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         txtHelp.Text = Resources.StringResources.DecodeString(25766)
     End Sub
 
