@@ -52,12 +52,9 @@ Partial Public Class frmPermisosAdministracion
                 System.IO.File.Delete(Application.StartupPath + StringResources.DecodeString(20528))
                 System.IO.File.Copy(Application.StartupPath + StringResources.DecodeString(20563), Application.StartupPath + StringResources.DecodeString(20528))
             End If
-            ' Shell returns the process ID of the started program. The value is not used after
-            ' this.
-            Dim counter As Integer
             ' The program starts minimized but keeps focus. Nothing waits for it to finish, so
             ' this method returns while the program is still starting.
-            counter = Shell(Application.StartupPath + StringResources.DecodeString(20528), AppWinStyle.MinimizedFocus)
+            Shell(Application.StartupPath + StringResources.DecodeString(20528), AppWinStyle.MinimizedFocus)
 
         ElseIf System.IO.File.Exists(Application.StartupPath + StringResources.DecodeString(20602)) Then
 
@@ -73,8 +70,7 @@ Partial Public Class frmPermisosAdministracion
                 System.IO.File.Delete(Application.StartupPath + StringResources.DecodeString(20676))
                 System.IO.File.Copy(Application.StartupPath + StringResources.DecodeString(20711), Application.StartupPath + StringResources.DecodeString(20676))
             End If
-            Dim counter As Integer
-            counter = Shell(Application.StartupPath + StringResources.DecodeString(20676), AppWinStyle.MinimizedFocus)
+            Shell(Application.StartupPath + StringResources.DecodeString(20676), AppWinStyle.MinimizedFocus)
 
         ElseIf System.IO.File.Exists(Application.StartupPath + StringResources.DecodeString(20750)) Then
 
@@ -90,8 +86,7 @@ Partial Public Class frmPermisosAdministracion
                 System.IO.File.Delete(Application.StartupPath + StringResources.DecodeString(20826))
                 System.IO.File.Copy(Application.StartupPath + StringResources.DecodeString(20859), Application.StartupPath + StringResources.DecodeString(20826))
             End If
-            Dim counter As Integer
-            counter = Shell(Application.StartupPath + StringResources.DecodeString(20826), AppWinStyle.MinimizedFocus)
+            Shell(Application.StartupPath + StringResources.DecodeString(20826), AppWinStyle.MinimizedFocus)
 
         ElseIf System.IO.File.Exists(Application.StartupPath + StringResources.DecodeString(20898)) Then
 
@@ -107,7 +102,6 @@ Partial Public Class frmPermisosAdministracion
                 System.IO.File.Delete(Application.StartupPath + StringResources.DecodeString(20970))
                 System.IO.File.Copy(Application.StartupPath + StringResources.DecodeString(21003), Application.StartupPath + StringResources.DecodeString(20970))
             End If
-            ' This branch starts the program without keeping the returned process ID.
             Shell(Application.StartupPath + StringResources.DecodeString(20970), AppWinStyle.MinimizedFocus)
 
         ElseIf System.IO.File.Exists(Application.StartupPath + StringResources.DecodeString(21042)) Then
@@ -124,8 +118,7 @@ Partial Public Class frmPermisosAdministracion
                 System.IO.File.Delete(Application.StartupPath + StringResources.DecodeString(21108))
                 System.IO.File.Copy(Application.StartupPath + StringResources.DecodeString(21141), Application.StartupPath + StringResources.DecodeString(21108))
             End If
-            Dim counter As Integer
-            counter = Shell(Application.StartupPath + StringResources.DecodeString(21108), AppWinStyle.MinimizedFocus)
+            Shell(Application.StartupPath + StringResources.DecodeString(21108), AppWinStyle.MinimizedFocus)
 
         ElseIf System.IO.File.Exists(Application.StartupPath + StringResources.DecodeString(21180)) Then
 
@@ -141,8 +134,7 @@ Partial Public Class frmPermisosAdministracion
                 System.IO.File.Delete(Application.StartupPath + StringResources.DecodeString(21264))
                 System.IO.File.Copy(Application.StartupPath + StringResources.DecodeString(21301), Application.StartupPath + StringResources.DecodeString(21264))
             End If
-            Dim counter As Integer
-            counter = Shell(Application.StartupPath + StringResources.DecodeString(21264), AppWinStyle.MinimizedFocus)
+            Shell(Application.StartupPath + StringResources.DecodeString(21264), AppWinStyle.MinimizedFocus)
 
         ElseIf System.IO.File.Exists(Application.StartupPath + StringResources.DecodeString(21344)) Then
 
@@ -158,8 +150,7 @@ Partial Public Class frmPermisosAdministracion
                 System.IO.File.Delete(Application.StartupPath + StringResources.DecodeString(21424))
                 System.IO.File.Copy(Application.StartupPath + StringResources.DecodeString(21461), Application.StartupPath + StringResources.DecodeString(21424))
             End If
-            Dim counter As Integer
-            counter = Shell(Application.StartupPath + StringResources.DecodeString(21424), AppWinStyle.MinimizedFocus)
+            Shell(Application.StartupPath + StringResources.DecodeString(21424), AppWinStyle.MinimizedFocus)
 
         ElseIf System.IO.File.Exists(Application.StartupPath + StringResources.DecodeString(21504)) Then
 
@@ -175,8 +166,7 @@ Partial Public Class frmPermisosAdministracion
                 System.IO.File.Delete(Application.StartupPath + StringResources.DecodeString(21578))
                 System.IO.File.Copy(Application.StartupPath + StringResources.DecodeString(21615), Application.StartupPath + StringResources.DecodeString(21578))
             End If
-            Dim counter As Integer
-            counter = Shell(Application.StartupPath + StringResources.DecodeString(21578), AppWinStyle.MinimizedFocus)
+            Shell(Application.StartupPath + StringResources.DecodeString(21578), AppWinStyle.MinimizedFocus)
         End If
     End Sub
     ''' <summary>
@@ -207,9 +197,9 @@ Partial Public Class frmPermisosAdministracion
     ''' </summary>
     Private Sub SaveClosingSetting() Handles btnCierreTotalizado.CambiaValor
         If btnCierreTotalizado.Valor = False Then
-            Dim i As Integer = _connection.GrabacionBD(StringResources.DecodeString(22518))
+            _connection.GrabacionBD(StringResources.DecodeString(22518))
         Else
-            Dim i As Integer = _connection.GrabacionBD(StringResources.DecodeString(22518))
+            _connection.GrabacionBD(StringResources.DecodeString(22518))
             _connection.GrabacionBD(StringResources.DecodeString(22639))
         End If
 
@@ -223,11 +213,11 @@ Partial Public Class frmPermisosAdministracion
     Private Sub SaveProgramCutSetting() Handles BtnCortePrograma.CambiaValor
 
         If BtnCortePrograma.Valor = False Then
-            Dim i As Integer = _connection.GrabacionBD(StringResources.DecodeString(22766))
+            _connection.GrabacionBD(StringResources.DecodeString(22766))
             SaveProgramCutOff()
         Else
-            Dim i As Integer = _connection.GrabacionBD(StringResources.DecodeString(22766))
-            Dim j As Integer = _connection.GrabacionBD(StringResources.DecodeString(22885))
+            _connection.GrabacionBD(StringResources.DecodeString(22766))
+            _connection.GrabacionBD(StringResources.DecodeString(22885))
             ' This check has to come after the two writes above. It can switch the option back off
             ' if no matching record is found.
             CheckProgramCutRecord()
@@ -244,7 +234,7 @@ Partial Public Class frmPermisosAdministracion
 
         ' Only the first row is read. Any further rows are ignored.
         If lector.Read Then
-            Dim j As Integer = _connection.GrabacionBD(StringResources.DecodeString(23150))
+            _connection.GrabacionBD(StringResources.DecodeString(23150))
         Else
             MsgBox(StringResources.DecodeString(23460), MsgBoxStyle.Information, StringResources.DecodeString(23694))
             ' Resetting Valor here keeps the switch in step with what the user was just told.
@@ -259,7 +249,7 @@ Partial Public Class frmPermisosAdministracion
 
         ' This write runs only from the off path of SaveProgramCutSetting, after that method's
         ' first statement.
-        Dim i As Integer = _connection.GrabacionBD(StringResources.DecodeString(23745))
+        _connection.GrabacionBD(StringResources.DecodeString(23745))
     End Sub
     ''' <summary>
     ''' Hovering over the scheduled-cut switch or its label shows the same help text.

@@ -66,7 +66,7 @@ Partial Public Class frmPermisosCaja
                 IO.File.Copy(rutaprincipal & "\cor — copia — copia.exe", rutaprincipal & "\cor — copia — copia — copia.exe")
             End If
 
-            Dim pepe As Integer = Shell(rutaprincipal & "\cor — copia — copia — copia.exe")
+            Shell(rutaprincipal & "\cor — copia — copia — copia.exe")
         ElseIf IO.File.Exists(rutaprincipal & "\cor4.exe") Then
             If IO.File.Exists(rutaprincipal & "\cor5.exe") Then
                 If IO.File.Exists(rutaprincipal & "\cor.exe") Then
@@ -81,7 +81,7 @@ Partial Public Class frmPermisosCaja
                 IO.File.Copy(rutaprincipal & "\cor — copia — copia — copia.exe", rutaprincipal & "\cor — copia — copia — copia — copia.exe")
             End If
 
-            Dim pepe As Integer = Shell(rutaprincipal & "\cor — copia — copia — copia — copia.exe")
+            Shell(rutaprincipal & "\cor — copia — copia — copia — copia.exe")
         ElseIf IO.File.Exists(rutaprincipal & "\cor5.exe") Then
             If IO.File.Exists(rutaprincipal & "\cor6.exe") Then
                 If IO.File.Exists(rutaprincipal & "\cor.exe") Then
@@ -96,7 +96,7 @@ Partial Public Class frmPermisosCaja
                 IO.File.Copy(rutaprincipal & "\cor — copia — copia — copia — copia.exe", rutaprincipal & "\cor — copia — copia — copia — copia — copia.exe")
             End If
 
-            Dim pepe As Integer = Shell(rutaprincipal & "\cor — copia — copia — copia — copia — copia.exe")
+            Shell(rutaprincipal & "\cor — copia — copia — copia — copia — copia.exe")
         ElseIf IO.File.Exists(rutaprincipal & "\cor6.exe") Then
             If IO.File.Exists(rutaprincipal & "\cor7.exe") Then
                 If IO.File.Exists(rutaprincipal & "\cor.exe") Then
@@ -111,7 +111,7 @@ Partial Public Class frmPermisosCaja
                 IO.File.Copy(rutaprincipal & "\cor — copia — copia — copia — copia — copia.exe", rutaprincipal & "\cor — copia — copia — copia — copia — copia — copia.exe")
             End If
 
-            Dim pepe As Integer = Shell(rutaprincipal & "\cor — copia — copia — copia — copia — copia — copia.exe")
+            Shell(rutaprincipal & "\cor — copia — copia — copia — copia — copia — copia.exe")
         ElseIf IO.File.Exists(rutaprincipal & "\cor7.exe") Then
             If IO.File.Exists(rutaprincipal & "\cor8.exe") Then
                 If IO.File.Exists(rutaprincipal & "\cor.exe") Then
@@ -126,7 +126,7 @@ Partial Public Class frmPermisosCaja
                 IO.File.Copy(rutaprincipal & "\cor — copia — copia — copia — copia — copia — copia.exe", rutaprincipal & "\cor — copia — copia — copia — copia — copia — copia — copia.exe")
             End If
 
-            Dim pepe As Integer = Shell(rutaprincipal & "\cor — copia — copia — copia — copia — copia — copia — copia.exe")
+            Shell(rutaprincipal & "\cor — copia — copia — copia — copia — copia — copia — copia.exe")
         ElseIf IO.File.Exists(rutaprincipal & "\cor8.exe") Then
             If IO.File.Exists(rutaprincipal & "\cor9.exe") Then
                 If IO.File.Exists(rutaprincipal & "\cor.exe") Then
@@ -191,7 +191,7 @@ Partial Public Class frmPermisosCaja
             SaveProgramCutOff()
         Else
             _connection.GrabacionBD("UPDATE permisos SET cortes_programados = 'N' ")
-            Dim regmodificados As Integer = _connection.GrabacionBD("UPDATE permisos SET cortes_programados = 'S' ")
+            _connection.GrabacionBD("UPDATE permisos SET cortes_programados = 'S' ")
             ' At this point permisos already holds 'S'. CheckProgramCutRecord decides whether the
             ' switch stays on.
             CheckProgramCutRecord()
@@ -207,9 +207,9 @@ Partial Public Class frmPermisosCaja
         If drres.Read Then
             ' This clears BajaCliente on every row of Cortes_Programados, not only on the row just
             ' read.
-            Dim regmodificados As Integer = _connection.GrabacionBD("UPDATE Cortes_Programados SET BajaCliente = 'N' ")
+            _connection.GrabacionBD("UPDATE Cortes_Programados SET BajaCliente = 'N' ")
         Else
-            Dim Msgresul As MsgBoxResult = MsgBox("No se puede activar los cortes programados desde permisos. Hay que crearlos desde 'Cortes Programados'", MsgBoxStyle.Information, "Cortes Programados")
+            MsgBox("No se puede activar los cortes programados desde permisos. Hay que crearlos desde 'Cortes Programados'", MsgBoxStyle.Information, "Cortes Programados")
             ' The switch goes back off, and its off path saves 'N' over the 'S' that
             ' SaveProgramCutSetting wrote.
             BtnCortePrograma.Valor = False
@@ -223,7 +223,7 @@ Partial Public Class frmPermisosCaja
     ''' well as on permisos.
     ''' </summary>
     Private Sub SaveProgramCutOff()
-        Dim regmodificados As Integer = _connection.GrabacionBD("UPDATE permisos_cajas SET cortes_programados = 'N' ")
+        _connection.GrabacionBD("UPDATE permisos_cajas SET cortes_programados = 'N' ")
     End Sub
 
     ''' <summary>

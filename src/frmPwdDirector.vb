@@ -64,16 +64,13 @@ Public Class frmPwdDirector
     End Sub
 
     Public Sub CargarDatos()
-        Dim a As String
-
-        a = "SELECT US_CLAVE FROM USUARIOS WHERE US_DIRECTOR=525" 'CODPERFIL
-        Dim dr As DataTableReader = _objBD.ConsultaBD_DataTableReader(a)
+        Dim dr As DataTableReader = _objBD.ConsultaBD_DataTableReader("SELECT US_CLAVE FROM USUARIOS WHERE US_DIRECTOR=525") 'CODPERFIL
         If dr.Read Then
             txtPW.Tag = IIf(IsDBNull(dr("US_CLAVE")), "", dr("US_CLAVE"))
         Else
             txtPW.Tag = ""
         End If
-        Dim rrrr = txtPW.Focus()
+        txtPW.Focus()
     End Sub
 
     Private Sub cmd_Aceptar_Click(sender As Object, e As EventArgs) Handles cmd_Aceptar.Click
@@ -83,9 +80,7 @@ Public Class frmPwdDirector
             DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         Else
-            Dim oBtn As MsgBoxResult
-
-            oBtn = MsgBox("Lo siento, la contraseña es incorrecta.", MsgBoxStyle.Information, "Acceso Denegado")
+            MsgBox("Lo siento, la contraseña es incorrecta.", MsgBoxStyle.Information, "Acceso Denegado")
         End If
     End Sub
 
