@@ -116,8 +116,7 @@ Public Class frmOpciones
 
     Private Sub traducirControles()
         ' With an empty language the designer texts stay as they are.
-        If idiomaTrad = "" Then
-        Else
+        If idiomaTrad <> "" Then
             oIdiomasAux = New UtilidadesNet.IdiomasNet
             oIdiomasAux.TraducirFormulario(cnn, Me)
         End If
@@ -130,7 +129,7 @@ Public Class frmOpciones
 
     Private Sub CambiarBaseDeDatos()
         'Obtener base de datos
-        Dim myStream As String = ""
+        Dim archivo As String = ""
         Dim openFileDialog1 As OpenFileDialog
         Dim cad As String
 
@@ -146,32 +145,25 @@ Public Class frmOpciones
         If openFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
             Try
-                myStream = openFileDialog1.FileName
-                If myStream.Length > 0 Then
-                    cad = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & myStream
+                archivo = openFileDialog1.FileName
+                If archivo.Length > 0 Then
+                    cad = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & archivo
                     Dim cnnElegida As New OleDb.OleDbConnection(cad)
                     cnnElegida.Open()
                     cnn = cnnElegida
-                Else
-
                 End If
             Catch Ex As Exception
-                Dim result As Windows.Forms.DialogResult = MessageBox.Show(("DEBES ELEGIR UNA BASE DE DATOS" & (Chr(13) & ("ENTRE LAS POSIBLES: " & (Chr(13) & Ex.Message)))))
+                MessageBox.Show("DEBES ELEGIR UNA BASE DE DATOS" & vbCr & "ENTRE LAS POSIBLES: " & vbCr & Ex.Message)
             End Try
-        Else
-
         End If
 
 
     End Sub
 
     Public Function obtenerNombreBD() As String
-        Dim res As String
-        res = ""
         ' Keeps the file name up to its first dot and uppercases it: "Gestion.copia.mdb" gives
         ' "GESTION".
-        res = Split(Path.GetFileName(cnn.DataSource), ".")(0)
-        Return UCase(res)
+        Return UCase(Split(Path.GetFileName(cnn.DataSource), ".")(0))
     End Function
     ''' <summary>
     ''' Both outputs are returned ByRef. If caracteristicas has no row, both stay "".

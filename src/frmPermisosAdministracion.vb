@@ -133,7 +133,7 @@ Partial Public Class frmPermisosAdministracion
             ' CInt(False) is 0, so a null value counts as "off". Any non-zero number turns the
             ' manager password prompt on in the next line.
             Dim permisoGerencia As Integer = CInt(IIf(IsDBNull(lector(StringResources.DecodeString(6521))), False, lector(StringResources.DecodeString(6521))))
-            Me.btnPedirClaveGerencia.Valor = CBool(IIf(permisoGerencia = 0, False, True))
+            Me.btnPedirClaveGerencia.Valor = permisoGerencia <> 0
         Else
             Me.btnPedirClaveGerencia.Valor = False
             Me._storedText = ""
